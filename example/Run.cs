@@ -1,4 +1,4 @@
-#:project ../002_DebuggingInterfaceMain/src
+#:project ../DebuggingInterfaceMain/src
 // Does the robot's part: runs the workflow that args[0] maps to.
 var activity = UiPath.MapFilePathToActivity_93063903935340c8aab522ec692cb083.MapFilePathToActivity(args[0]);
 if (activity == null)
